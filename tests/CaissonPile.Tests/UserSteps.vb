@@ -1,0 +1,93 @@
+Imports System.IO
+Imports PluginHost.modPluginHost
+
+''' <summary>
+''' Plays the user's part in the plug-in's modal windows. Each step waits until a form of its type
+''' is shown, then runs on that form's thread; Execute opens the plug-in as the example host does
+''' and returns once the plug-in's window is closed. A step that fails, or a form that never
+''' shows, closes every window and fails the test.
+''' </summary>
+Friend Class UserSteps
+    Private Const WaitLimit As Integer = 10000
+
+    Private ReadOnly Steps As New Queue(Of Func(Of Boolean))
+    Private Failure As Exception
+
+    Public SekoItem As DataTable = NewSekoItem()
+    Public SekoLineItemEditTable As DataTable = NewSekoLineItemEditTable()
+    Public SettingValue As DataTable = NewSettingValue()
+    Public SekisanSuryo As Integer = 1
+
+    ''' <summary>
+    ''' Adds a step to run once a form of type T is shown.
+    ''' </summary>
+    Public Function [On](Of T As Form)(ByVal [Step] As Action(Of T)) As UserSteps
+        Steps.Enqueue(Function()
+                          Dim f As T = Application.OpenForms.OfType(Of T).LastOrDefault(Function(o) o.Visible)
+                          If f Is Nothing Then Return False
+                          [Step](f)
+                          Return True
+                      End Function)
+        Return Me
+    End Function
+
+    Public Function Execute() As DialogResult
+        Dim Waited As Integer = 0
+        Dim Timer As New Timer With {.Interval = 20}
+        AddHandler Timer.Tick, Sub()
+                                   If Steps.Count = 0 OrElse Failure IsNot Nothing Then Exit Sub
+                                   Try
+                                       Waited += Timer.Interval
+                                       If Waited > WaitLimit Then Throw New TimeoutException("A step's form was not shown.")
+                                       Dim [Step] As Func(Of Boolean) = Steps.Peek
+                                       If [Step]() Then
+                                           Steps.Dequeue()
+                                           Waited = 0
+                                       End If
+                                   Catch ex As Exception
+                                       Failure = ex
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse.ToArray
+                                           f.Close()
+                                       Next
+                                   End Try
+                               End Sub
+        Timer.Start()
+        Dim Plugin As DaikaHyoCalcPlugin.IPlugin = New Plugin
+        Dim Result As DialogResult
+        Try
+            Result = Plugin.Execute(1, SekoItem, New DataTable, SekoLineItemEditTable, New DataRow() {}, New DataTable, SekisanSuryo, SettingValue)
+        Finally
+            Timer.Dispose()
+        End Try
+        If Failure IsNot Nothing Then Throw New Exception("A step failed.", Failure)
+        Assert.Empty(Steps)
+        Return Result
+    End Function
+End Class
+
+''' <summary>
+''' Runs each test in a folder of its own, where the plug-in keeps its settings file.
+''' </summary>
+Public MustInherit Class PluginTestBase
+    Implements IDisposable
+
+    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath, Path.GetRandomFileName)
+    Private ReadOnly StartFolder As String = Environment.CurrentDirectory
+
+    Protected Sub New()
+        Directory.CreateDirectory(Folder)
+        Environment.CurrentDirectory = Folder
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Environment.CurrentDirectory = StartFolder
+        Directory.Delete(Folder, True)
+    End Sub
+
+    ''' <summary>
+    ''' The ItemName of each row that grd shows, in order.
+    ''' </summary>
+    Friend Shared Function Shown(ByVal grd As DataGridView, ByVal Column As String) As Object()
+        Return grd.Rows.Cast(Of DataGridViewRow).Select(Function(r) DirectCast(r.DataBoundItem, DataRowView)(Column)).ToArray
+    End Function
+End Class
