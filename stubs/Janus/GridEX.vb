@@ -75,7 +75,7 @@ Namespace Janus.Windows.GridEX
 
         Private Source As Object
         Private Member As String = ""
-        Private Layout As GridEXLayout = New GridEXLayout
+        Private DesignLayout As GridEXLayout = New GridEXLayout
 
         Public Property AlternatingColors As Boolean
         Public Property ColumnSetHeaders As InheritableBoolean
@@ -119,10 +119,10 @@ Namespace Janus.Windows.GridEX
 
         Public Property DesignTimeLayout As GridEXLayout
             Get
-                Return Layout
+                Return DesignLayout
             End Get
             Set(ByVal value As GridEXLayout)
-                Layout = value
+                DesignLayout = value
                 For Each Column As DataGridViewColumn In Columns
                     Column.Visible = IsShown(Column)
                 Next
@@ -176,8 +176,8 @@ Namespace Janus.Windows.GridEX
         End Function
 
         Private Function IsShown(ByVal Column As DataGridViewColumn) As Boolean
-            If String.IsNullOrEmpty(Layout.LayoutString) Then Return True
-            For Each Key As String In Layout.LayoutString.Split(","c)
+            If String.IsNullOrEmpty(DesignLayout.LayoutString) Then Return True
+            For Each Key As String In DesignLayout.LayoutString.Split(","c)
                 If String.Equals(Key.Trim, Column.DataPropertyName, StringComparison.OrdinalIgnoreCase) Then Return True
             Next
             Return False

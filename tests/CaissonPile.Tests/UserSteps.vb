@@ -85,7 +85,17 @@ Public MustInherit Class PluginTestBase
     End Sub
 
     ''' <summary>
-    ''' The ItemName of each row that grd shows, in order.
+    ''' Walks to the last step, 数量反映, and presses 登録 there.
+    ''' </summary>
+    Friend Shared Sub Register(ByVal f As frmPlugin)
+        Do While f.btnNext.Enabled
+            f.btnNext.PerformClick()
+        Loop
+        f.btnOK.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' The Column field of each row that grd shows, in order.
     ''' </summary>
     Friend Shared Function Shown(ByVal grd As DataGridView, ByVal Column As String) As Object()
         Return grd.Rows.Cast(Of DataGridViewRow).Select(Function(r) DirectCast(r.DataBoundItem, DataRowView)(Column)).ToArray
