@@ -27,7 +27,7 @@ Partial Public Class frmPlugin
                 Case "B1"
                     B1Rows = DstCaissonPile1.B1.Select("Length = " & cmbLength.SelectedValue)
                     If B1Rows.Length > 0 Then
-                        SetDiameterItem("２．５を超え２．５以下", B1Rows(0).L25)
+                        SetDiameterItem("２．５以上　３．０以下", B1Rows(0).L25)
                         SetDiameterItem("３．０を超え３．５以下", B1Rows(0).L30)
                         SetDiameterItem("３．５を超え４．０以下", B1Rows(0).L35)
                     End If

@@ -11,7 +11,7 @@ Public Class PluginTests
         Dim User As New UserSteps
         User.On(Of frmPlugin)(Sub(f)
                                   Caption = f.Text
-                                  Methods = f.cmbMethod.Items.Cast(Of Janus.Windows.EditControls.UIComboBoxItem).Select(Function(i) i.Text).ToArray
+                                  Methods = Texts(f.cmbMethod)
                                   Items = Shown(f.grdSekoLineItem, "ItemName")
                                   f.btnCancel.PerformClick()
                               End Sub)
