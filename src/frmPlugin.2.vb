@@ -56,11 +56,10 @@ Partial Public Class frmPlugin
             .SelectStdItem()
         End With
 
-        ' If restoring the method changes the selection, its handler rebuilds cmbLength and moves
-        ' it to the standard item. A saved length only survives if its row comes after the method
-        ' row.
+        ' Restoring the method rebuilds cmbLength and cmbDiameter, so the method row is restored
+        ' first and the saved length and diameter after it, whatever order the rows were saved in.
         SettingValueRow = GetSettingValueRow(SettingValue, Me.Plugin.PluginName)
-        For Each r As DataRow In SettingValueRow
+        For Each r As DataRow In SettingValueRow.OrderBy(Function(x) CStr(x.Item("ItemName")) <> cmbMethod.Name)
             OrValidate(r)
             Select Case r.Item("ItemName")
                 Case cmbLength.Name

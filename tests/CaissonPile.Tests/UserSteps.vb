@@ -107,12 +107,19 @@ Public MustInherit Class PluginTestBase
     End Sub
 
     ''' <summary>
-    ''' Walks to the last step, 数量反映, and presses 登録 there.
+    ''' Walks to the last step, 数量反映.
     ''' </summary>
-    Friend Shared Sub Register(ByVal f As frmPlugin)
+    Friend Shared Sub GoToLast(ByVal f As frmPlugin)
         Do While f.btnNext.Enabled
             f.btnNext.PerformClick()
         Loop
+    End Sub
+
+    ''' <summary>
+    ''' Walks to the last step and presses 登録 there.
+    ''' </summary>
+    Friend Shared Sub Register(ByVal f As frmPlugin)
+        GoToLast(f)
         f.btnOK.PerformClick()
     End Sub
 
