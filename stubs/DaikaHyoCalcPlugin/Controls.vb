@@ -92,7 +92,6 @@ Public Class ucNumericEditBox
     Public Event ValueChanged As EventHandler
 
     Private NumericValue As Decimal
-    Private Showing As Boolean
 
     Public Property ForcusAction As Action
     Public Property SkipByLength As Boolean
@@ -109,36 +108,25 @@ Public Class ucNumericEditBox
     End Sub
 
     ''' <summary>
-    ''' Nothing (or DBNull) is taken as 0.
+    ''' Nothing (or DBNull) is taken as 0. A value is shown as the text, and the text read back
+    ''' gives the value, so both go through OnTextChanged.
     ''' </summary>
     Public Property Value As Object
         Get
             Return NumericValue
         End Get
         Set(ByVal value As Object)
-            Dim NewValue As Decimal = If(value Is Nothing OrElse IsDBNull(value), 0D, CDec(value))
-            Showing = True
-            Try
-                MyBase.Text = NewValue.ToString
-            Finally
-                Showing = False
-            End Try
-            SetValue(NewValue)
+            MyBase.Text = If(value Is Nothing OrElse IsDBNull(value), 0D, CDec(value)).ToString
         End Set
     End Property
 
-    Private Sub SetValue(ByVal NewValue As Decimal)
-        If NewValue = NumericValue Then Exit Sub
-        NumericValue = NewValue
-        RaiseEvent ValueChanged(Me, EventArgs.Empty)
-    End Sub
-
     Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
         MyBase.OnTextChanged(e)
-        If Showing Then Exit Sub
         Dim Typed As Decimal
         If Not Decimal.TryParse(Text, Typed) Then Typed = 0
-        SetValue(Typed)
+        If Typed = NumericValue Then Exit Sub
+        NumericValue = Typed
+        RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
 
     Protected Overrides Sub OnEnter(ByVal e As EventArgs)
