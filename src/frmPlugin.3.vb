@@ -9,7 +9,7 @@ Partial Public Class frmPlugin
 
     Private Sub SetDiameter()
         cmbDiameter.Items.Clear()
-        If IsNothing(cmbMethod.SelectedValue) = False OrElse IsNothing(cmbLength.SelectedValue) = False Then
+        If IsNothing(cmbMethod.SelectedValue) = False AndAlso IsNothing(cmbLength.SelectedValue) = False Then
             Dim ARows() As dstCaissonPile.ARow
             Dim B1Rows() As dstCaissonPile.B1Row
             Dim B2Rows() As dstCaissonPile.B2Row

@@ -95,4 +95,18 @@ Public Class SavedChoiceTests
         Assert.Equal(Choices, Restored)
         Assert.Equal(0, Layers)
     End Sub
+
+    <Fact>
+    Public Sub ASavedLengthTheMethodLacksOpensWithNoLengthOrBand()
+        Dim Restored As String() = Nothing
+        Dim User As New UserSteps
+        User.SettingValue.Rows.Add("CaissonPile", "cmbMethod", "Ａ工法", 1)
+        User.SettingValue.Rows.Add("CaissonPile", "cmbLength", "２０を超え２５以下", 1)
+        User.On(Of frmPlugin)(Sub(f)
+                                  Restored = {f.cmbMethod.Text, f.cmbLength.Text, f.cmbDiameter.Text}
+                                  f.btnCancel.PerformClick()
+                              End Sub)
+        User.Execute()
+        Assert.Equal({"Ａ工法", "", ""}, Restored)
+    End Sub
 End Class
