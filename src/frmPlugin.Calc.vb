@@ -89,9 +89,9 @@ Partial Public Class frmPlugin
             Case tabJinkenhi.Name : tabStep.SelectedTab = tabZairyohi
             Case tabZairyohi.Name : tabStep.SelectedTab = tabUntentanka
             Case tabUntentanka.Name : tabStep.SelectedTab = tabCalc
-            Case tabCalc.Name : tabStep.SelectedTab = tabShowGeid
+            Case tabCalc.Name : tabStep.SelectedTab = tabShowGrid
             ' The last step has no next page; btnNext is disabled there anyway.
-            Case tabShowGeid.Name
+            Case tabShowGrid.Name
         End Select
     End Sub
 
@@ -127,7 +127,7 @@ Partial Public Class frmPlugin
                 btnOK.Enabled = False
                 btnBack.Enabled = True
                 btnNext.Enabled = True
-            Case tabShowGeid.Name
+            Case tabShowGrid.Name
                 lblStep5.ForeColor = SystemColors.ControlText
                 btnOK.Enabled = True
                 btnBack.Enabled = True
@@ -147,7 +147,7 @@ Partial Public Class frmPlugin
     ''' Length.
     ''' </summary>
     Private Sub CalcSekoSuryo()
-        ClacD()
+        CalcD()
         CalcSewayaku()
         CalcTunnelTokushukou()
         CalcTokushuSagyoin()
@@ -160,14 +160,14 @@ Partial Public Class frmPlugin
     End Sub
 
     Private Sub numAlpha_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numAlpha.ValueChanged
-        ClacD()
+        CalcD()
     End Sub
 
     Private Sub numD1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numD1.ValueChanged
-        ClacD()
+        CalcD()
     End Sub
 
-    Private Sub ClacD()
+    Private Sub CalcD()
         ' For example, alpha 0.9, D1 2.0 and Length 10 give D = 18.
         numD.Value = numAlpha.Value * numD1.Value * Length
     End Sub

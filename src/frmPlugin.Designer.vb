@@ -71,7 +71,7 @@ Partial Class frmPlugin
         Me.lblTd = New System.Windows.Forms.Label
         Me.numD = New DaikaHyoCalcPlugin.ucNumericEditBox
         Me.Label4 = New System.Windows.Forms.Label
-        Me.tabShowGeid = New Janus.Windows.UI.Tab.UITabPage
+        Me.tabShowGrid = New Janus.Windows.UI.Tab.UITabPage
         Me.UcGroupBox16 = New DaikaHyoCalcPlugin.ucGroupBox
         Me.grdSekoLineItem = New DaikaHyoCalcPlugin.ucGridEx
         Me.UiTabPage2 = New Janus.Windows.UI.Tab.UITabPage
@@ -126,7 +126,7 @@ Partial Class frmPlugin
         CType(Me.DstCaissonPile1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UcPanelAutoFit2.SuspendLayout()
         Me.UcPanelAutoFit1.SuspendLayout()
-        Me.tabShowGeid.SuspendLayout()
+        Me.tabShowGrid.SuspendLayout()
         CType(Me.UcGroupBox16, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UcGroupBox16.SuspendLayout()
         CType(Me.grdSekoLineItem, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -167,7 +167,7 @@ Partial Class frmPlugin
         Me.tabStep.Office2007ColorScheme = Janus.Windows.UI.Office2007ColorScheme.Black
         Me.tabStep.Size = New System.Drawing.Size(604, 595)
         Me.tabStep.TabIndex = 4
-        Me.tabStep.TabPages.AddRange(New Janus.Windows.UI.Tab.UITabPage() {Me.tabJinkenhi, Me.tabZairyohi, Me.tabUntentanka, Me.tabCalc, Me.tabShowGeid, Me.UiTabPage2})
+        Me.tabStep.TabPages.AddRange(New Janus.Windows.UI.Tab.UITabPage() {Me.tabJinkenhi, Me.tabZairyohi, Me.tabUntentanka, Me.tabCalc, Me.tabShowGrid, Me.UiTabPage2})
         Me.tabStep.VisualStyle = Janus.Windows.UI.Tab.TabVisualStyle.Office2003
         '
         'tabJinkenhi
@@ -1061,13 +1061,13 @@ Partial Class frmPlugin
         Me.Label4.TabIndex = 0
         Me.Label4.Text = "深礎杭1本当たり施工日数（d）"
         '
-        'tabShowGeid
+        'tabShowGrid
         '
-        Me.tabShowGeid.Controls.Add(Me.UcGroupBox16)
-        Me.tabShowGeid.Location = New System.Drawing.Point(1, 20)
-        Me.tabShowGeid.Name = "tabShowGeid"
-        Me.tabShowGeid.Size = New System.Drawing.Size(685, 591)
-        Me.tabShowGeid.Text = "数量反映"
+        Me.tabShowGrid.Controls.Add(Me.UcGroupBox16)
+        Me.tabShowGrid.Location = New System.Drawing.Point(1, 20)
+        Me.tabShowGrid.Name = "tabShowGrid"
+        Me.tabShowGrid.Size = New System.Drawing.Size(685, 591)
+        Me.tabShowGrid.Text = "数量反映"
         '
         'UcGroupBox16
         '
@@ -1478,7 +1478,7 @@ Partial Class frmPlugin
         CType(Me.DstCaissonPile1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.UcPanelAutoFit2.ResumeLayout(False)
         Me.UcPanelAutoFit1.ResumeLayout(False)
-        Me.tabShowGeid.ResumeLayout(False)
+        Me.tabShowGrid.ResumeLayout(False)
         CType(Me.UcGroupBox16, System.ComponentModel.ISupportInitialize).EndInit()
         Me.UcGroupBox16.ResumeLayout(False)
         CType(Me.grdSekoLineItem, System.ComponentModel.ISupportInitialize).EndInit()
