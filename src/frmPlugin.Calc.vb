@@ -174,7 +174,7 @@ Partial Public Class frmPlugin
 
     Private Sub CalcSewayaku()
         Dim D As Single = numD.Value
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSewayaku.Text, D * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSewayaku.Text, D * SekisanSuryo / StdSuryo)
     End Sub
 
     ''' <summary>
@@ -201,38 +201,38 @@ Partial Public Class frmPlugin
                     End If
             End Select
         End If
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTunnelTokushukou.Text, D * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTunnelTokushukou.Text, D * SekisanSuryo / StdSuryo)
     End Sub
 
     Private Sub CalcTokushuSagyoin()
         Dim D As Single = numD.Value
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTokushuSagyoin.Text, D * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTokushuSagyoin.Text, D * SekisanSuryo / StdSuryo)
     End Sub
 
     Private Sub CalcFutsuSagyoin()
         Dim D As Single = numD.Value
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbFutsuSagyoin.Text, D * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbFutsuSagyoin.Text, D * SekisanSuryo / StdSuryo)
     End Sub
 
     Private Sub CalcClamShell()
         Dim D As Single = numD.Value
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbClamShell.Text, D * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbClamShell.Text, D * SekisanSuryo / StdSuryo)
     End Sub
 
     Private Sub CalcCrane()
         Dim D As Single = numD.Value
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbCrane.Text, D * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbCrane.Text, D * SekisanSuryo / StdSuryo)
     End Sub
 
     Private Sub CalcSmallBackhoe()
         Dim D As Single = numD.Value
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSmallBackhoe.Text, D * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSmallBackhoe.Text, D * SekisanSuryo / StdSuryo)
     End Sub
 
     Private Sub CalcOra()
         ' The tower line item uses 1.5 times D.
         Dim D As Single = numD.Value * 1.5
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbOra.Text, D * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbOra.Text, D * SekisanSuryo / StdSuryo)
     End Sub
 
     Private Sub CalcZappi()
