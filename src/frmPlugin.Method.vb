@@ -75,16 +75,15 @@ Partial Public Class frmPlugin
                 ' "SortId,DoshitsuName,Doshitsu,Length". Lines without a comma, such as a trailing
                 ' blank line, are skipped.
                 Case "Doshitsu"
-                    Dim Modeltype() As String
-                    Dim work As String = r.Item("Value")
-                    For Each rIdx In Split(work, vbNewLine)
-                        Modeltype = rIdx.Split(",")
-                        If Modeltype.Length > 1 Then
+                    Dim Fields() As String
+                    For Each Layer As String In Split(r.Item("Value"), vbNewLine)
+                        Fields = Layer.Split(",")
+                        If Fields.Length > 1 Then
                             Dim rc As dstCaissonPile.DoshitsuRow = DstCaissonPile1.Doshitsu.NewRow()
-                            rc.SortId = Modeltype(0)
-                            rc.DoshitsuName = Modeltype(1)
-                            rc.Doshitsu = Modeltype(2)
-                            rc.Length = Modeltype(3)
+                            rc.SortId = Fields(0)
+                            rc.DoshitsuName = Fields(1)
+                            rc.Doshitsu = Fields(2)
+                            rc.Length = Fields(3)
                             Me.DstCaissonPile1.Doshitsu.Rows.Add(rc)
                         End If
                     Next
